@@ -1,5 +1,11 @@
 Public Class MainScreen
 
+    ' Mono's HttpWebRequest goes on in the thread's SynchronizationContext: with WinForms' own one
+    ' installed, a service call from a click handler now and then waits on itself until it times out.
+    Shared Sub New()
+        System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
     Private Sub btnList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnList.Click
         lstFiles.Items.Clear()
         Try
