@@ -40,11 +40,17 @@ Public Class FileStoreServiceTests
             Screen.txtPassword.Text = "secret"
             Screen.btnList.PerformClick()
             Assert.Equal(New String() {"Big", "Manual"}, Screen.lstFiles.Items.Cast(Of FileStore.ProductListItem).Select(Function(i) i.ProductName))
+            Dim Listed As String = Screen.lblStatus.Text
+            Screen.btnDownload.PerformClick()
+            Assert.Equal(Listed, Screen.lblStatus.Text)
             Screen.lstFiles.SelectedIndex = 1
             Screen.btnDownload.PerformClick()
             Dim Saved As String = Path.Combine(Path.GetTempPath(), "Manual.txt")
             Assert.Equal("Saved " & Saved, Screen.lblStatus.Text)
             Assert.Equal("Read me first.", File.ReadAllText(Saved))
+            Screen.lstFiles.SelectedIndex = Screen.lstFiles.Items.Add(New FileStore.ProductListItem With {.FileId = 99, .ProductName = "Gone"})
+            Screen.btnDownload.PerformClick()
+            Assert.Equal("Nothing came for Gone", Screen.lblStatus.Text)
         End Using
     End Sub
 
