@@ -57,6 +57,7 @@ Public Class clsFileStore
         Bin = System.Convert.FromBase64String(Decode)
         Dim Result As MemoryStream = New MemoryStream
         Result.Write(Bin, 0, Bin.Length)
+        Result.Position = 0
 
         Dim TestString As String = Result.ToString
 
@@ -68,9 +69,9 @@ Public Class clsFileStore
         Dim Result As Integer
 
         Result = InStr(ErrorString, "System.Exception:")
-        FirstString = ErrorString.Split("S"c)
+        FirstString = Split(ErrorString, "System.Exception:")
         If FirstString.GetLength(0) > 1 Then
-            SecondString = FirstString(1).Split("a"c)
+            SecondString = Split(FirstString(1), " at ")
             Return Trim(SecondString(0))
         End If
         Return ""
@@ -110,7 +111,7 @@ Public Class clsFileStore
         Try
 
             Dim DESalg As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider()
-            Dim UE As UnicodeEncoding = New UnicodeEncoding()
+            Dim UE As UnicodeEncoding = New UnicodeEncoding(False, False)
             Dim dataToDecrypt As Byte()
             Dim ms As MemoryStream = New MemoryStream()
             Dim DerivedPassword As Rfc2898DeriveBytes
@@ -127,8 +128,8 @@ Public Class clsFileStore
 
             Dim encStream As CryptoStream = New CryptoStream(mdout, DESalg.CreateDecryptor(), CryptoStreamMode.Read)
 
-            Dim writer As StreamWriter = New StreamWriter(msDec)
-            Dim decStream As StreamReader = New StreamReader(encStream)
+            Dim writer As StreamWriter = New StreamWriter(msDec, UE)
+            Dim decStream As StreamReader = New StreamReader(encStream, UE)
             Dim Final As String = decStream.ReadToEnd ' read decrypted string back 
             writer.Write(Final) ' send decrypted string forwards
             writer.Flush()

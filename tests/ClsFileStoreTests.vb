@@ -9,20 +9,20 @@ Public Class ClsFileStoreTests
         Assert.Equal(Data, File.ReadAllBytes(FileName))
         File.Delete(FileName)
         Assert.Equal("Setup für 1.0", clsFileStore.SaveToString(Encoded))
-        Assert.Equal(Data, clsFileStore.SaveToMemoryStream(Encoded).ToArray())
+        Assert.Equal("Setup für 1.0", New StreamReader(clsFileStore.SaveToMemoryStream(Encoded)).ReadToEnd())
     End Sub
 
     <Fact>
     Public Sub DecryptGivesTheTextBackOnlyWithTheSameKey()
-        Dim Secret As String = clsFileStore.Encrypt("Install 1.0", "first key")
-        Assert.Equal("Install 1.0", clsFileStore.Decrypt(Secret, "first key"))
+        Dim Secret As String = clsFileStore.Encrypt("Install für 1.0", "first key")
+        Assert.Equal("Install für 1.0", clsFileStore.Decrypt(Secret, "first key"))
         Assert.Throws(Of Security.Cryptography.CryptographicException)(Function() clsFileStore.Decrypt(Secret, "second key"))
         Assert.Equal("BYPASS", clsFileStore.Decrypt(clsFileStore.GetDummyVSCOMID(), FileStoreService.FileEncryptionKey))
     End Sub
 
     <Fact>
-    Public Sub GetExceptionTakesTheTextFromTheFirstSToTheNextA()
-        Assert.Equal("ystem.Exception: Disk full", clsFileStore.GetException("System.Exception: Disk full at Setup.Run()"))
+    Public Sub GetExceptionTakesTheMessageAfterTheSystemExceptionMarker()
+        Assert.Equal("Invalid password", clsFileStore.GetException("SoapException: Server error ---> System.Exception: Invalid password at Setup.Run()"))
         Assert.Equal("", clsFileStore.GetException("disk full"))
     End Sub
 End Class
