@@ -6,21 +6,24 @@ Public Class cHardware
     Public Shared Function GetProcessorId() As String
         Dim ProcID As String = String.Empty
         Dim query As New SelectQuery("Win32_processor")
-        Dim search As New ManagementObjectSearcher(query)
-
-        For Each info As ManagementObject In search.Get()
-            ProcID = info("processorId").ToString()
-        Next
+        Using search As New ManagementObjectSearcher(query)
+            Using results As ManagementObjectCollection = search.Get()
+                For Each info As ManagementObject In results
+                    ProcID = info("processorId").ToString()
+                Next
+            End Using
+        End Using
 
         Return ProcID
     End Function
 
     Public Shared Function GetHDDSerialNumber() As String
-        Dim disk As New ManagementObject( _
+        Using disk As New ManagementObject( _
              "Win32_LogicalDisk.DeviceID=""C:""")
 
-        Dim diskProperty As PropertyData = disk.Properties("VolumeSerialNumber")
-        Return diskProperty.Value.ToString()
+            Dim diskProperty As PropertyData = disk.Properties("VolumeSerialNumber")
+            Return diskProperty.Value.ToString()
+        End Using
     End Function
 #End Region
 

@@ -12,15 +12,28 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
         Private ReadOnly Query As SelectQuery
 
         Public Sub New(ByVal query As SelectQuery)
             Me.Query = query
         End Sub
 
-        Public Function [Get]() As ManagementObject()
-            Return New ManagementObject() {New ManagementObject(Query.ClassName)}
+        Public Function [Get]() As ManagementObjectCollection
+            Return New ManagementObjectCollection From {New ManagementObject(Query.ClassName)}
         End Function
+
+        ' The stand-in holds nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    Public Class ManagementObjectCollection
+        Inherits Collections.Generic.List(Of ManagementObject)
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class PropertyData
@@ -32,10 +45,14 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObject
+        Implements IDisposable
         Private ReadOnly Path As String
 
         Public Sub New(ByVal path As String)
             Me.Path = path
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
         Default Public ReadOnly Property Item(ByVal propertyName As String) As Object
