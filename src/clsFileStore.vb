@@ -28,9 +28,8 @@ Public Class clsFileStore
     End Function
     Public Shared Function SaveToFile(ByVal Decode As String, ByVal FileName As String) As Boolean
         Dim Bin() As Byte
-        Dim B64 As String = Decode
 
-        Bin = System.Convert.FromBase64String(B64)
+        Bin = System.Convert.FromBase64String(Decode)
         If File.Exists(FileName) Then
             File.Delete(FileName)
         End If
@@ -59,16 +58,12 @@ Public Class clsFileStore
         Result.Write(Bin, 0, Bin.Length)
         Result.Position = 0
 
-        Dim TestString As String = Result.ToString
-
         Return Result
     End Function
     Public Shared Function GetException(ByVal ErrorString As String) As String
         Dim FirstString As String()
         Dim SecondString As String()
-        Dim Result As Integer
 
-        Result = InStr(ErrorString, "System.Exception:")
         FirstString = Split(ErrorString, "System.Exception:")
         If FirstString.GetLength(0) > 1 Then
             SecondString = Split(FirstString(1), " at ")
@@ -78,11 +73,8 @@ Public Class clsFileStore
     End Function
     Public Shared Function Encrypt(ByVal text As String, ByVal key As String) As String
         Try
-            Dim result As String
             Dim DESalg As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider()
             Dim UE As UnicodeEncoding = New UnicodeEncoding()
-            Dim DESIV As Byte()
-            Dim DESKey As Byte()
             Dim dataToEncrypt As Byte()
             dataToEncrypt = UE.GetBytes(text)
             Dim ms As MemoryStream = New MemoryStream()
@@ -90,16 +82,13 @@ Public Class clsFileStore
             Dim salt As Byte() = Encoding.ASCII.GetBytes("<SALT_PLACEHOLDER>")
             DerivedPassword = New Rfc2898DeriveBytes(key, salt)
 
-            DESKey = DerivedPassword.GetBytes(24)
-            DESalg.Key = DESKey
-            DESIV = DerivedPassword.GetBytes(8)
-            DESalg.IV = DESIV
+            DESalg.Key = DerivedPassword.GetBytes(24)
+            DESalg.IV = DerivedPassword.GetBytes(8)
 
             Dim encStream As CryptoStream = New CryptoStream(ms, DESalg.CreateEncryptor(), CryptoStreamMode.Write)
             encStream.Write(dataToEncrypt, 0, dataToEncrypt.Length)
             encStream.FlushFinalBlock()
-            result = Convert.ToBase64String(ms.ToArray)
-            Return result
+            Return Convert.ToBase64String(ms.ToArray)
 
         Catch ex As Exception
             Throw
@@ -113,20 +102,17 @@ Public Class clsFileStore
             Dim DESalg As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider()
             Dim UE As UnicodeEncoding = New UnicodeEncoding(False, False)
             Dim dataToDecrypt As Byte()
-            Dim ms As MemoryStream = New MemoryStream()
             Dim DerivedPassword As Rfc2898DeriveBytes
-            Dim DESKey As Byte()
             Dim salt As Byte() = Encoding.ASCII.GetBytes("<SALT_PLACEHOLDER>")
             DerivedPassword = New Rfc2898DeriveBytes(key, salt)
             dataToDecrypt = Convert.FromBase64String(text)
             Dim msDec As MemoryStream = New MemoryStream ' decrypted value
-            Dim mdout As MemoryStream = New MemoryStream(dataToDecrypt) ' encrypted value
+            Dim msEnc As MemoryStream = New MemoryStream(dataToDecrypt) ' encrypted value
 
-            DESKey = DerivedPassword.GetBytes(24)
-            DESalg.Key = DESKey
+            DESalg.Key = DerivedPassword.GetBytes(24)
             DESalg.IV = DerivedPassword.GetBytes(8)
 
-            Dim encStream As CryptoStream = New CryptoStream(mdout, DESalg.CreateDecryptor(), CryptoStreamMode.Read)
+            Dim encStream As CryptoStream = New CryptoStream(msEnc, DESalg.CreateDecryptor(), CryptoStreamMode.Read)
 
             Dim writer As StreamWriter = New StreamWriter(msDec, UE)
             Dim decStream As StreamReader = New StreamReader(encStream, UE)
