@@ -41,19 +41,14 @@ Public Class cHardware
             cpuLong = cpuID.PadRight(hddID.Length)
             hddLong = hddID
         End If
-        Dim shdCPU() As Byte = System.Text.Encoding.ASCII.GetBytes(cpuLong)
-        Dim shdHDD() As Byte = System.Text.Encoding.ASCII.GetBytes(hddLong)
+        Dim cpuBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(cpuLong)
+        Dim hddBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(hddLong)
 
-        For i As Integer = 0 To shdCPU.Length - 1
-            Dim b As Integer = shdCPU(i)
-            Dim c As Integer = shdHDD(i)
-            Dim xor1 As Integer = b Xor c
-            shdCPU(i) = CType(xor1, Byte)
+        For i As Integer = 0 To cpuBytes.Length - 1
+            cpuBytes(i) = cpuBytes(i) Xor hddBytes(i)
         Next
 
-        Dim shdStr As String = Convert.ToBase64String(shdCPU)
-
-        Return shdStr
+        Return Convert.ToBase64String(cpuBytes)
 
     End Function
 
