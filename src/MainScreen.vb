@@ -9,11 +9,11 @@ Public Class MainScreen
     Private Sub btnList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnList.Click
         lstFiles.Items.Clear()
         Try
-            Dim FileStoreQuest As New FileStore.CANM8FileStoreSoapClient
+            Dim FileStoreClient As New FileStore.CANM8FileStoreSoapClient
             Dim HardwareCode As String = cHardware.GetUniqueID()
             Dim VSCOMID As String = clsFileStore.GetDummyVSCOMID()
-            AddItems(FileStoreQuest.GetAvailableSoftware(txtEmail.Text, txtPassword.Text, String.Empty, HardwareCode, VSCOMID, String.Empty))
-            AddItems(FileStoreQuest.GetAvailableDocuments(txtEmail.Text, txtPassword.Text, String.Empty, HardwareCode, VSCOMID, String.Empty))
+            AddItems(FileStoreClient.GetAvailableSoftware(txtEmail.Text, txtPassword.Text, String.Empty, HardwareCode, VSCOMID, String.Empty))
+            AddItems(FileStoreClient.GetAvailableDocuments(txtEmail.Text, txtPassword.Text, String.Empty, HardwareCode, VSCOMID, String.Empty))
             lblStatus.Text = lstFiles.Items.Count & " files offered"
         Catch ex As Exception
             lblStatus.Text = ex.Message

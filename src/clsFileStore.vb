@@ -9,9 +9,9 @@ Public Class clsFileStore
     End Function
     Public Shared Function GetFile(ByVal UserName As String, ByVal Password As String, ByVal FileID As Integer, ByVal VSCOMID As String, ByVal SoftwareId As String) As String
         Dim value As String
-        Dim FileStoreQuest As New FileStore.CANM8FileStoreSoapClient
-        value = FileStoreQuest.GetFileById(UserName, Password, FileID, VSCOMID, SoftwareId)
-        FileStoreQuest = Nothing
+        Dim FileStoreClient As New FileStore.CANM8FileStoreSoapClient
+        value = FileStoreClient.GetFileById(UserName, Password, FileID, VSCOMID, SoftwareId)
+        FileStoreClient = Nothing
         If value.Length > 0 Then
             value = Decrypt(value, FileEncryptionKey)
             Return value
